@@ -12,6 +12,11 @@ Public Class AppConfig
     ''' </summary>
     Friend Const CFG_SECTION As String = "CabineTrack.Syritec.ScanningStations.DockDoors"
 
+    ''' <summary>
+    ''' The settings file's name, in the install folder (and, before that, in the program's folder).
+    ''' </summary>
+    Friend Const CFG_FILE As String = Chr(68) & Chr(111) & Chr(99) & Chr(107) & Chr(68) & Chr(111) & Chr(111) & Chr(114) & Chr(115) & Chr(46) & Chr(106) & Chr(115) & Chr(111) & Chr(110)
+
     ''Window Bounds
     Private ReadOnly defaultBounds As New Rectangle(0, 0, 0, 0)
 
@@ -412,8 +417,7 @@ Public Class AppConfig
         ' The folder and file name are fixed here, so every instance sharing one install location
         ' reads and writes the same file.
         provider.ConfigurationFile =
-            IO.Path.Combine(GlobalFunctions.ApplicationInstallLocation(),
-                            Chr(68) & Chr(111) & Chr(99) & Chr(107) & Chr(68) & Chr(111) & Chr(111) & Chr(114) & Chr(115) & Chr(46) & Chr(106) & Chr(115) & Chr(111) & Chr(110))
+            IO.Path.Combine(GlobalFunctions.ApplicationInstallLocation(), CFG_FILE)
 
         provider.EncryptionKey = "ENCRYPTION_KEY_PLACEHOLDER"
 

@@ -55,6 +55,7 @@ Partial Public Class FrmOptions
         ' registered there.
         MValidator = New FormValidator
         AddHandler MValidator.MovingFocusToControl, AddressOf MValidator_MovingFocusToControl
+        Validator = MValidator
 
         LoadAppConfig()
         Exit Sub
@@ -102,8 +103,8 @@ no_config:
         MValidator.AddInteger(Me.txtAudioTmr, App.Configuration.G400BeepTmr, 0, 99999)
         Me.chkStackLight.Checked = App.Configuration.UserG400
         Me.chkStackAudio.Checked = App.Configuration.UseAudio
-        ' Any value other than exactly "BEEP", including an empty one, selects Drone.
-        If App.Configuration.G400AudioType = "BEEP" Then
+        ' "beep" in any letter case selects Beep. Any other value, including an empty one, selects Drone.
+        If UCase(App.Configuration.G400AudioType) = "BEEP" Then
             Me.btnBeep.Checked = True
             Me.btnDrone.Checked = False
         Else
@@ -128,8 +129,8 @@ no_config:
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         ' Options are saved only when every field passes validation. Otherwise the dialog stays
         ' open.
-        If Not ValidateOptions() Then Exit Sub
-        SaveOptions()
+        If Not IsValidData() Then Exit Sub
+        SaveConfig()
 
         DialogResult = DialogResult.OK
     End Sub
@@ -193,7 +194,7 @@ no_config:
         m_currentTabPage = c
         ' When the validator moves focus no button is passed, so the button is looked up from the
         ' page name to build the title.
-        If b Is Nothing Then b = FindButtonMap(tlpMenu, GetButtonName(c))
+        If b Is Nothing Then b = FindButtonFromTabPage(tlpMenu, GetButtonName(c))
         If b IsNot Nothing Then
             lblOptionName.Text = b.Text & " Options"
         Else

@@ -15,7 +15,7 @@ Partial Public Class FrmOptions
     Private Function IsValidData() As Boolean
         If Not Validator.IsControlValid(txtCoreEndpointName) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(CoreEndpointNameHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            ' Tab indexes 0, 3 and 5 depend on the order of pages in tbcPanels. Reordering the
+            ' Tab indexes 0, 1 and 3 depend on the order of pages in tbcPanels. Reordering the
             ' pages sends the user to the wrong tab.
             tbcPanels.SelectedTab = tbcPanels.TabPages(0)
             txtCoreEndpointName.Select()
@@ -39,55 +39,55 @@ Partial Public Class FrmOptions
         End If
         If Not Validator.IsControlValid(txtAnt1RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant1RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt1RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt2RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant2RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt2RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt3RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant3RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt3RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt4RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant4RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt4RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt1RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant1RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt1RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt2RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant2RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt2RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt3RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant3RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt3RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt4RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant4RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtAnt4RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtReaderIP) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(ReaderIPHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtReaderIP.Select()
             Return False
         End If
@@ -97,7 +97,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtUserId1.Select()
             Return False
         End If
@@ -107,7 +107,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtUserId2.Select()
             Return False
         End If
@@ -117,7 +117,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtUserId3.Select()
             Return False
         End If
@@ -127,7 +127,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
             txtUserId4.Select()
             Return False
         End If
@@ -137,7 +137,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(5)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
             txtStackLightIP.Select()
             Return False
         End If
@@ -147,7 +147,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(5)
+            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
             txtAudioTmr.Select()
             Return False
         End If
@@ -250,7 +250,7 @@ Partial Public Class FrmOptions
         Next
         If btn Is Nothing Then Return
         btn.BackColor = Color.LightGreen
-        SetShortcut(btn)
+        MoveMenu(btn)
     End Sub
     ''' <summary>
     ''' Keeps btnDrone the opposite of btnBeep. The change fires btnDrone_CheckedChanged, which sets

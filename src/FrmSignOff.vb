@@ -86,8 +86,21 @@ Public Class FrmSignOff
         'returns as hex by replacing the hyphens With ""  
     End Function
 
+    Public Sub New(Action As String)
+        InitializeComponent()
+        Me.Action = Action
+    End Sub
+
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
+        ' A port that can't be opened is logged, and the dialog stays open so the user can cancel.
+        Try
+            ser = New IO.Ports.SerialPort(App.Configuration.COMPort)
+            ser.Open()
+            AddHandler ser.DataReceived, AddressOf ser_DataReceived
+        Catch ex As Exception
+            AppLogger.LogMsg(LogLevel.Error, "Badge reader port " & App.Configuration.COMPort & " could not be opened", ex)
+        End Try
     End Sub
 
     Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
