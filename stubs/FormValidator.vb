@@ -9,7 +9,7 @@ Namespace RenleTro.Windows.Forms
         Private ReadOnly m_rules As New Collections.Generic.Dictionary(Of Control, Func(Of String, Boolean))
 
         Private Sub Add(box As Control, value As Object, rule As Func(Of String, Boolean))
-            box.Text = value.ToString()
+            box.Text = CStr(value)
             m_rules(box) = rule
         End Sub
 
