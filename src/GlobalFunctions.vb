@@ -15,10 +15,11 @@ Public Class clsGlobalFunctions
     ''' install location, unless a settings file is already there.
     ''' </summary>
     Public Sub MoveApplicationFromOldLocation()
+        Dim folder = ApplicationInstallLocation()
         Dim oldFile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, AppConfig.CFG_FILE)
-        Dim newFile = IO.Path.Combine(ApplicationInstallLocation(), AppConfig.CFG_FILE)
+        Dim newFile = IO.Path.Combine(folder, AppConfig.CFG_FILE)
         If IO.File.Exists(oldFile) AndAlso Not IO.File.Exists(newFile) Then
-            IO.Directory.CreateDirectory(ApplicationInstallLocation())
+            IO.Directory.CreateDirectory(folder)
             IO.File.Move(oldFile, newFile)
         End If
     End Sub

@@ -1,6 +1,8 @@
 Public Class SettingsTests
     Inherits StationTest
 
+    Private ReadOnly oldFile As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, AppConfig.CFG_FILE)
+
     <Fact>
     Public Sub FirstLoadWritesFactoryDefaultsAndLaterLoadsReadChangesBack()
         Assert.True(IO.File.Exists(SettingsFile))
@@ -19,7 +21,6 @@ Public Class SettingsTests
     Public Sub SettingsFileInTheProgramFolderIsMovedToTheInstallFolder()
         App.Configuration.StationName = "Old Door"
         App.Configuration.Write()
-        Dim oldFile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, AppConfig.CFG_FILE)
         IO.File.Move(SettingsFile, oldFile)
 
         Assert.Equal("Old Door", LoadSettings().StationName)
@@ -29,7 +30,6 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub SettingsFileInTheProgramFolderIsLeftWhenTheInstallFolderHasOne()
-        Dim oldFile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, AppConfig.CFG_FILE)
         IO.File.Copy(SettingsFile, oldFile)
         App.Configuration.StationName = "New Door"
         App.Configuration.Write()
