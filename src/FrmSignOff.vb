@@ -68,13 +68,16 @@ Public Class FrmSignOff
                         End If
                     End While
                     ' Only digits are kept, so 0x01 followed by "12345" gives "12345". Setting the
-                    ' text raises TextChanged, which checks the ID.
+                    ' text raises TextChanged, which checks the ID. InitialRead is cleared after it,
+                    ' so a scan without digits, or a failed check, still lets the next scan be read.
                     txtID.Text = System.Text.RegularExpressions.Regex.Replace(TagString, "[^0-9]", "")
+                    InitialRead = False
 
                 End If
             End If
         Catch ex As Exception
-
+            InitialRead = False
+            AppLogger.LogMsg(LogLevel.Error, "Error Reading Badge", ex)
         End Try
 
     End Sub

@@ -99,7 +99,7 @@ Public Class G400_IO
         SendPacket(MELLELIO.CabineTrack.TagStructure.Enums.MessageTypes.ioSetOutput, 1, o.XmlSerialize)
     End Sub
     Public Sub Flash_Off(LED As Integer, OnTime As Integer, OffTime As Integer, Optional Count As Integer = -1)
-        Dim o As New OutputChange(LED, OutputChange.LEDStates.Flash, 300, 300, 3)
+        Dim o As New OutputChange(LED, OutputChange.LEDStates.Flash, OnTime, OffTime, Count)
         SendPacket(MELLELIO.CabineTrack.TagStructure.Enums.MessageTypes.ioSetOutput, 1, o.XmlSerialize)
     End Sub
 

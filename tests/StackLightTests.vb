@@ -51,6 +51,13 @@ Public Class StackLightTests
     End Sub
 
     <Fact>
+    Public Sub FlashSendsTheCallersTimingAndCount()
+        Dim light As New G400_IO("127.0.0.1", Port)
+        light.Flash_Off(3, 100, 200, 4)
+        Assert.Equal({"3,Flash,100,200,4"}, Packets(1))
+    End Sub
+
+    <Fact>
     Public Sub UnreachableControllerIsLoggedAndTheStationGoesOn()
         RenleTro.Logger.AppLogger.Add(New RenleTro.Logger.FileLogger(RenleTro.Logger.LogLevel.DefaultLevel))
         Dim closedPort = Port
