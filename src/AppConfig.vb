@@ -8,7 +8,7 @@ Public Class AppConfig
     Inherits AppConfiguration
 
     ''' <summary>
-    ''' Where clsPortalConfig gets information from.
+    ''' The section of the settings file that holds these settings.
     ''' </summary>
     Friend Const CFG_SECTION As String = "CabineTrack.Syritec.ScanningStations.DockDoors"
 
@@ -259,33 +259,33 @@ Public Class AppConfig
         Bounds = defaultBounds
 
         'Main Window State
-        WindowState = FormWindowState.Normal
+        WindowState = DEFAULT_WINDOW_STATE
 
         InstalledResourceCode = Chr(90) & Chr(66) & Chr(80) & Chr(69)
 
         'Purge Portal observation that are older than a number of days.
-        PortalObservationsPurgeDays = 180
+        PortalObservationsPurgeDays = DEFAULT_PORTAL_OBSERVATIONS_PURGE_DAYS
 
         'Keep the observation log record for n number of days.
-        ObservationLogPurgeDays = 180
+        ObservationLogPurgeDays = DEFAULT_OBSERVATION_LOG_PURGE_DAYS
 
         'Enable debug log for debugging 
-        VerboseLoggingEnabled = False
+        VerboseLoggingEnabled = DEFAULT_VERBOSE_LOGGING
 
         ''DataTypeData
         'Item Code 
         PlantCode = Chr(79) & Chr(107) & Chr(108) & Chr(97) & Chr(104) & Chr(111) & Chr(109) & Chr(97) & Chr(32) & Chr(67) & Chr(105) & Chr(116) & Chr(121)
 
-        PlantValue = 1
+        PlantValue = DEFAULT_PLANT_VALUE
 
         'Line Code 
         LineCode = Chr(82) & Chr(101) & Chr(99) & Chr(111) & Chr(100) & Chr(101)
 
-        LineValue = 5
+        LineValue = DEFAULT_LINE_VALUE
 
-        SKUCode = ""
+        SKUCode = DEFAULT_SKU_CODE
 
-        GTINValue = 0
+        GTINValue = DEFAULT_GTIN_VALUE
 
         CoreEndPointName = Chr(110) & Chr(101) & Chr(116) & Chr(84) & Chr(99) & Chr(112) & Chr(95) & Chr(67) & Chr(111) & Chr(114) & Chr(101) & Chr(77) & Chr(97) & Chr(105) & Chr(110)
 
@@ -294,7 +294,7 @@ Public Class AppConfig
         PrinterIPAddress = Chr(49) & Chr(55) & Chr(50) & Chr(46) & Chr(49) & Chr(54) & Chr(46) & Chr(48) & Chr(46) & Chr(50)
 
         'Time Out
-        MessageTimeOut_Seconds = 10
+        MessageTimeOut_Seconds = DEFAULT_MESSAGE_TIMEOUT_SECONDS
 
         'Current Date
         CurrentDate = New Date(2021, 12, 14)
@@ -309,15 +309,15 @@ Public Class AppConfig
         RFID_Session = Chr(83) & Chr(101) & Chr(115) & Chr(115) & Chr(105) & Chr(111) & Chr(110) & Chr(49)
 
         ' The trigger duration defaults to 10 seconds.
-        RFID_ROSpecTriggerDuration = 10 'in seconds
+        RFID_ROSpecTriggerDuration = DEFAULT_ROSPEC_TRIGGER_DURATION 'in seconds
 
-        Tags_Read_Count = 0
+        Tags_Read_Count = DEFAULT_TAGS_READ_COUNT
 
-        ' The literal carries only a time of day. Its date part is the minimum Date value, not the
+        ' The constant carries only a time of day. Its date part is the minimum Date value, not the
         ' day the defaults were set.
-        Previous_Time_Interval = #12:00:00 PM#
+        Previous_Time_Interval = DEFAULT_PREVIOUS_TIME_INTERVAL
 
-        Msg_Warning_Interval = 5
+        Msg_Warning_Interval = DEFAULT_MSG_WARNING_INTERVAL
 
         View_Font_Size = Chr(77) & Chr(101) & Chr(100) & Chr(105) & Chr(117) & Chr(109)
 
@@ -357,15 +357,15 @@ Public Class AppConfig
         Ant4UserId = Chr(50) & Chr(51) & Chr(48)
 
         ''
-        TagRemoveFromList = 300
+        TagRemoveFromList = DEFAULT_TAG_REMOVE_FROM_LIST
 
-        DuplicateTagRead = 300
+        DuplicateTagRead = DEFAULT_DUPLICATE_TAG_READ
 
-        OverrideProduct = False
+        OverrideProduct = DEFAULT_OVERRIDE_PRODUCT
 
-        RFID_ScanTime_Sec = 300
+        RFID_ScanTime_Sec = DEFAULT_RFID_SCAN_TIME_SEC
 
-        ' RescanResetTmr, WriteTimeOut_sec and G400IPPort take their defaults from the constants
+        ' RescanResetTmr, WriteTimeOut_sec and G400IPPort also take their defaults from the constants
         ' above. Changing one of those constants changes the factory value here.
         RescanResetTmr = DEFAULT_RESCAN_RESET_TMR
 
@@ -373,21 +373,21 @@ Public Class AppConfig
 
         ConveyerType = Chr(65) & Chr(108) & Chr(119) & Chr(97) & Chr(121) & Chr(115)
 
-        UserIDs = ""
+        UserIDs = DEFAULT_USER_IDS
 
-        MsgToggle = False
+        MsgToggle = DEFAULT_MSG_TOGGLE
 
-        PauseSystem = False
+        PauseSystem = DEFAULT_PAUSE_SYSTEM
 
-        UseAudio = True
+        UseAudio = DEFAULT_USE_AUDIO
 
-        UserG400 = True
+        UserG400 = DEFAULT_USE_G400
 
         G400IPAddress = Chr(49) & Chr(55) & Chr(50) & Chr(46) & Chr(49) & Chr(54) & Chr(46) & Chr(48) & Chr(46) & Chr(51)
 
         G400IPPort = DEFAULT_G400_IP_PORT
 
-        G400BeepTmr = 0
+        G400BeepTmr = DEFAULT_G400_BEEP_TMR
 
         G400AudioType = Chr(68) & Chr(114) & Chr(111) & Chr(110) & Chr(101)
 
@@ -419,7 +419,7 @@ Public Class AppConfig
         provider.ConfigurationFile =
             IO.Path.Combine(GlobalFunctions.ApplicationInstallLocation(), CFG_FILE)
 
-        provider.EncryptionKey = "ENCRYPTION_KEY_PLACEHOLDER"
+        provider.EncryptionKey = ENCRYPTION_KEY
 
         provider.PropertiesToEncrypt = ""
 
