@@ -17,7 +17,7 @@ Partial Public Class FrmOptions
 
     Private ReadOnly m_osKeyboardButtonHelper As New RenleTro.OnScreenKeyboardButton
 
-    Private MValidator As FormValidator
+    Private Validator As FormValidator
 
 #End Region 'Form Variables
 
@@ -32,8 +32,8 @@ Partial Public Class FrmOptions
 
     Protected Overrides Sub OnLoad(e As EventArgs)
         ' With no configuration the base OnLoad is skipped as well, so Load handlers never run and
-        ' MValidator stays Nothing. Anything that uses the validator cannot assume it exists.
-        If App.Configuration Is Nothing Then GoTo no_config
+        ' Validator stays Nothing. Anything that uses the validator cannot assume it exists.
+        If App.Configuration Is Nothing Then Exit Sub
 
         MyBase.OnLoad(e)
         lblVersion.Text = "Version - " & My.Application.Info.Version.ToString
@@ -53,26 +53,21 @@ Partial Public Class FrmOptions
 
         ' The validator has to exist before LoadAppConfig, because every validated field is
         ' registered there.
-        MValidator = New FormValidator
-        AddHandler MValidator.MovingFocusToControl, AddressOf MValidator_MovingFocusToControl
-        Validator = MValidator
+        Validator = New FormValidator
+        AddHandler Validator.MovingFocusToControl, AddressOf Validator_MovingFocusToControl
 
         LoadAppConfig()
-        Exit Sub
-
-no_config:
-
     End Sub
 
     Private Sub LoadAppConfig()
-        If App.Configuration Is Nothing Then GoTo no_config
+        If App.Configuration Is Nothing Then Exit Sub
 
         'general options
-        MValidator.AddNotBlank(Me.txtCoreEndpointName, App.Configuration.CoreEndPointName)
-        MValidator.AddNotBlank(Me.txtStationName, App.Configuration.StationName)
-        MValidator.AddNotBlank(Me.txtCOMPort, App.Configuration.COMPort)
+        Validator.AddNotBlank(Me.txtCoreEndpointName, App.Configuration.CoreEndPointName)
+        Validator.AddNotBlank(Me.txtStationName, App.Configuration.StationName)
+        Validator.AddNotBlank(Me.txtCOMPort, App.Configuration.COMPort)
         ' The rescan timer must be at least 1, while the audio timer below accepts 0.
-        MValidator.AddInteger(Me.txtRescanResetTimer, App.Configuration.RescanResetTmr, 1, 99999)
+        Validator.AddInteger(Me.txtRescanResetTimer, App.Configuration.RescanResetTmr, 1, 99999)
         Me.cbFontSize.SelectedItem = App.Configuration.View_Font_Size
         ' Setting Checked here raises CheckedChanged whenever the value differs, so the logger is
         ' switched during load, before OK is pressed.
@@ -80,27 +75,27 @@ no_config:
         Me.chkMsgToggle.Checked = App.Configuration.MsgToggle
 
         'RFID config options
-        MValidator.AddDouble(Me.txtAnt1RFIDPower, App.Configuration.Ant1TxPower_dBm, 10, 32, 5)
-        MValidator.AddDouble(Me.txtAnt2RFIDPower, App.Configuration.Ant2TxPower_dBm, 10, 32, 5)
-        MValidator.AddDouble(Me.txtAnt3RFIDPower, App.Configuration.Ant3TxPower_dBm, 10, 32, 5)
-        MValidator.AddDouble(Me.txtAnt4RFIDPower, App.Configuration.Ant4TxPower_dBm, 10, 32, 5)
-        MValidator.AddDouble(Me.txtAnt1RxSensitivity, App.Configuration.Ant1RxSens_dBm, -80, -30, 5)
-        MValidator.AddDouble(Me.txtAnt2RxSensitivity, App.Configuration.Ant2RxSens_dBm, -80, -30, 5)
-        MValidator.AddDouble(Me.txtAnt3RxSensitivity, App.Configuration.Ant3RxSens_dBm, -80, -30, 5)
-        MValidator.AddDouble(Me.txtAnt4RxSensitivity, App.Configuration.Ant4RxSens_dBm, -80, -30, 5)
-        MValidator.AddNotBlank(Me.txtUserId1, App.Configuration.Ant1UserId)
-        MValidator.AddNotBlank(Me.txtUserId2, App.Configuration.Ant2UserId)
-        MValidator.AddNotBlank(Me.txtUserId3, App.Configuration.Ant3UserId)
-        MValidator.AddNotBlank(Me.txtUserId4, App.Configuration.Ant4UserId)
+        Validator.AddDouble(Me.txtAnt1RFIDPower, App.Configuration.Ant1TxPower_dBm, 10, 32, 5)
+        Validator.AddDouble(Me.txtAnt2RFIDPower, App.Configuration.Ant2TxPower_dBm, 10, 32, 5)
+        Validator.AddDouble(Me.txtAnt3RFIDPower, App.Configuration.Ant3TxPower_dBm, 10, 32, 5)
+        Validator.AddDouble(Me.txtAnt4RFIDPower, App.Configuration.Ant4TxPower_dBm, 10, 32, 5)
+        Validator.AddDouble(Me.txtAnt1RxSensitivity, App.Configuration.Ant1RxSens_dBm, -80, -30, 5)
+        Validator.AddDouble(Me.txtAnt2RxSensitivity, App.Configuration.Ant2RxSens_dBm, -80, -30, 5)
+        Validator.AddDouble(Me.txtAnt3RxSensitivity, App.Configuration.Ant3RxSens_dBm, -80, -30, 5)
+        Validator.AddDouble(Me.txtAnt4RxSensitivity, App.Configuration.Ant4RxSens_dBm, -80, -30, 5)
+        Validator.AddNotBlank(Me.txtUserId1, App.Configuration.Ant1UserId)
+        Validator.AddNotBlank(Me.txtUserId2, App.Configuration.Ant2UserId)
+        Validator.AddNotBlank(Me.txtUserId3, App.Configuration.Ant3UserId)
+        Validator.AddNotBlank(Me.txtUserId4, App.Configuration.Ant4UserId)
         Me.cbEnableAnt1.Checked = App.Configuration.Ant1Enabled
         Me.cbEnableAnt2.Checked = App.Configuration.Ant2Enabled
         Me.cbEnableAnt3.Checked = App.Configuration.Ant3Enabled
         Me.cbEnableAnt4.Checked = App.Configuration.Ant4Enabled
-        MValidator.AddCustomRegEx(Me.txtReaderIP, App.Configuration.Impinj_Reader_Address, My.Resources.v4IPRegEx)
+        Validator.AddCustomRegEx(Me.txtReaderIP, App.Configuration.Impinj_Reader_Address, My.Resources.v4IPRegEx)
 
         'Beacon Light options
-        MValidator.AddCustomRegEx(Me.txtStackLightIP, App.Configuration.G400IPAddress, My.Resources.v4IPRegEx)
-        MValidator.AddInteger(Me.txtAudioTmr, App.Configuration.G400BeepTmr, 0, 99999)
+        Validator.AddCustomRegEx(Me.txtStackLightIP, App.Configuration.G400IPAddress, My.Resources.v4IPRegEx)
+        Validator.AddInteger(Me.txtAudioTmr, App.Configuration.G400BeepTmr, 0, 99999)
         Me.chkStackLight.Checked = App.Configuration.UserG400
         Me.chkStackAudio.Checked = App.Configuration.UseAudio
         ' "beep" in any letter case selects Beep. Any other value, including an empty one, selects Drone.
@@ -113,7 +108,7 @@ no_config:
         End If
 
         'security
-        MValidator.AddCustomRegEx(Me.txtUsrID, "", "^\w+$")
+        Validator.AddCustomRegEx(Me.txtUsrID, "", "^\w+$")
         If Not App.Configuration.UserIDs = "" Then
             ' UserIDs is a "/"-separated list, e.g. "A1/B2" gives two entries. Doubled slashes
             ' would add empty entries.
@@ -122,8 +117,6 @@ no_config:
                 Me.ListUsrIDs.Items.Add(sId)
             Next
         End If
-
-no_config:
     End Sub
 
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
@@ -144,8 +137,7 @@ no_config:
 #Region "Tab Navigation Methods"
 
     Private Sub mnuItems_Click(sender As Object, e As EventArgs) Handles btnGeneral.Click, btnRFIDReader.Click, btnSecurity.Click, btnStackLight.Click
-        Dim iSender As Button = TryCast(sender, Button)
-        SelectMenuButton(iSender)
+        SelectMenuButton(TryCast(sender, Button))
     End Sub
 
     Private Sub btnSetNewPassword_Click(sender As Object, e As EventArgs) Handles btnSetNewPassword.Click
@@ -170,7 +162,7 @@ no_config:
         End If
     End Sub
 
-    Public Sub MValidator_MovingFocusToControl(Ctrl As Control)
+    Public Sub Validator_MovingFocusToControl(Ctrl As Control)
         ' Only a control placed directly on a TabPage moves the menu. For a control inside a
         ' GroupBox the parent is not a TabPage, TryCast gives Nothing and MoveMenu ignores it.
         MoveMenu(TryCast(Ctrl.Parent, TabPage), Nothing)

@@ -5,8 +5,6 @@ Imports Westwind.Utilities
 Partial Public Class FrmOptions
     Inherits Form
 
-    Private Validator As RenleTro.Windows.Forms.FormValidator
-
     ''' <summary>
     ''' Checks run in this fixed order and stop at the first invalid control. The message is shown,
     ''' and where a tab is set, that tab is brought up so Select can move focus to the control. Only
@@ -15,15 +13,13 @@ Partial Public Class FrmOptions
     Private Function IsValidData() As Boolean
         If Not Validator.IsControlValid(txtCoreEndpointName) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(CoreEndpointNameHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            ' Tab indexes 0, 1 and 3 depend on the order of pages in tbcPanels. Reordering the
-            ' pages sends the user to the wrong tab.
-            tbcPanels.SelectedTab = tbcPanels.TabPages(0)
+            tbcPanels.SelectedTab = tabGeneral
             txtCoreEndpointName.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtStationName) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(StationNameHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(0)
+            tbcPanels.SelectedTab = tabGeneral
             txtStationName.Select()
             Return False
         End If
@@ -39,55 +35,55 @@ Partial Public Class FrmOptions
         End If
         If Not Validator.IsControlValid(txtAnt1RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant1RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt1RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt2RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant2RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt2RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt3RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant3RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt3RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt4RFIDPower) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant4RFIDPowerHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt4RFIDPower.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt1RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant1RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt1RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt2RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant2RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt2RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt3RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant3RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt3RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtAnt4RxSensitivity) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(Ant4RxSensitivityHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtAnt4RxSensitivity.Select()
             Return False
         End If
         If Not Validator.IsControlValid(txtReaderIP) Then
             RenleTro.Windows.Forms.BigMessageBox.Show(ReaderIPHasInvalidData, InvalidSettings, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtReaderIP.Select()
             Return False
         End If
@@ -97,7 +93,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtUserId1.Select()
             Return False
         End If
@@ -107,7 +103,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtUserId2.Select()
             Return False
         End If
@@ -117,7 +113,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtUserId3.Select()
             Return False
         End If
@@ -127,7 +123,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(1)
+            tbcPanels.SelectedTab = tabRFIDReader
             txtUserId4.Select()
             Return False
         End If
@@ -137,7 +133,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tabStackLight
             txtStackLightIP.Select()
             Return False
         End If
@@ -147,7 +143,7 @@ Partial Public Class FrmOptions
                                                             MessageBoxIcon.Error,
                                                             MessageBoxDefaultButton.Button1,
                                                             Nothing)
-            tbcPanels.SelectedTab = tbcPanels.TabPages(3)
+            tbcPanels.SelectedTab = tabStackLight
             txtAudioTmr.Select()
             Return False
         End If
@@ -280,18 +276,18 @@ Partial Public Class FrmOptions
             Return
         End If
 
-        Dim AlreadyUused As Boolean = False
+        Dim AlreadyUsed As Boolean = False
         ' A supervisor is marked by appending "sup" to the ID, so "1234" with the box checked
         ' becomes "1234sup". The duplicate check compares the whole string, so "1234" and
         ' "1234sup" count as different entries.
-        Dim usr As Object = txtUsrID.Text & (If(chkSupervisor.Checked, "sup", ""))
+        Dim usr As String = txtUsrID.Text & (If(chkSupervisor.Checked, "sup", ""))
         For Each lstItem As String In ListUsrIDs.Items
             If lstItem = usr Then
-                AlreadyUused = True
+                AlreadyUsed = True
                 Exit For
             End If
         Next
-        If AlreadyUused Then
+        If AlreadyUsed Then
             RenleTro.Windows.Forms.BigMessageBox.Show(UserIDAlreadyExists, UserIDExists, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, Nothing)
             Return
         End If
@@ -312,17 +308,17 @@ Partial Public Class FrmOptions
         End If
     End Sub
     Private Sub btnAddUser_Click(sender As Object, e As EventArgs) Handles btnAddUser.Click
-        Dim AlreadyUused As Boolean = False
+        Dim AlreadyUsed As Boolean = False
         ' Same encoding and duplicate rule as btnSaveUsr_Click. No selection is needed here, and
         ' an empty ID box still adds an entry: "" or "sup".
-        Dim usr As Object = txtUsrID.Text & (If(chkSupervisor.Checked, "sup", ""))
+        Dim usr As String = txtUsrID.Text & (If(chkSupervisor.Checked, "sup", ""))
         For Each lstItem As String In ListUsrIDs.Items
             If lstItem = usr Then
-                AlreadyUused = True
+                AlreadyUsed = True
                 Exit For
             End If
         Next
-        If AlreadyUused Then
+        If AlreadyUsed Then
             RenleTro.Windows.Forms.BigMessageBox.Show(UserIDAlreadyExists, UserIDExists, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, Nothing)
             Return
         End If

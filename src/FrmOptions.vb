@@ -60,25 +60,4 @@ Partial Public Class FrmOptions
     Friend WithEvents btnRemoveUsr As Button
     Friend WithEvents chkSupervisor As CheckBox
     Friend WithEvents btnSaveUsr As Button
-    ''' <summary>
-    ''' Declared without WithEvents, so no Handles clause can bind to this tab's events.
-    ''' </summary>
-    Private tabEmail As TabPage
-
-    ''' <summary>
-    ''' ReadOnly fields can only be assigned in a constructor or field initializer, so these
-    ''' references stay fixed for the life of the form.
-    ''' </summary>
-    Private ReadOnly _readerControl As LLRPControl
-    ''' <summary>
-    ''' Set no later than construction, so it cannot reflect state that changes after the
-    ''' constructor returns.
-    ''' </summary>
-    Private ReadOnly _initialized As Boolean
-    Private ReadOnly _keyboardButton As OnScreenKeyboardButton
-
-    ''' <summary>
-    ''' Not ReadOnly, so it may be replaced after construction.
-    ''' </summary>
-    Private _validator As FormValidator
 End Class
