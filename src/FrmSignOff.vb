@@ -17,7 +17,7 @@ Public Class FrmSignOff
         Dim TagString As String = ""
 
 
-        Dim terminator As Boolean = True
+        Dim reading As Boolean = True
         If Me.InvokeRequired Then
 
 
@@ -34,7 +34,7 @@ Public Class FrmSignOff
                 InitialRead = True
                 If ser.IsOpen Then
 
-                    While terminator = True
+                    While reading = True
 
                         Dim count As Int32 = ser.BytesToRead
                         Dim bytes(count - 1) As Byte
@@ -53,10 +53,10 @@ Public Class FrmSignOff
 
                         ' A CR-separated segment holding both 0x01 and 0x04 is cut from the 0x01
                         ' up to, but not including, the 0x04.
-                        For Each parms As String In TagString.Split(Chr(13))
+                        For Each segment As String In TagString.Split(Chr(13))
 
-                            If parms.Contains(Chr(&H1)) And parms.Contains(Chr(&H4)) Then
-                                TagString = parms.Substring(parms.IndexOf(Chr(&H1)), parms.IndexOf(Chr(&H4)) - parms.IndexOf(Chr(&H1)))
+                            If segment.Contains(Chr(&H1)) And segment.Contains(Chr(&H4)) Then
+                                TagString = segment.Substring(segment.IndexOf(Chr(&H1)), segment.IndexOf(Chr(&H4)) - segment.IndexOf(Chr(&H1)))
 
                             End If
                         Next
@@ -64,7 +64,7 @@ Public Class FrmSignOff
                         ' so a badge sent in several chunks is gathered into one string.
                         Threading.Thread.Sleep(200)
                         If ser.BytesToRead = 0 Then
-                            terminator = False
+                            reading = False
                         End If
                     End While
                     ' Only digits are kept, so 0x01 followed by "12345" gives "12345". Setting the
@@ -124,7 +124,7 @@ Public Class FrmSignOff
 
     Private Sub txtID_TextChanged(sender As Object, e As EventArgs) Handles txtID.TextChanged
         Dim IsValid As Boolean
-        Dim UserType As Boolean = False
+        Dim IsMaintenance As Boolean = False
         ' Clearing the box below raises TextChanged again, and this check stops the empty text
         ' from being validated as an ID.
         If txtID.Text <> "" Then
@@ -136,27 +136,27 @@ Public Class FrmSignOff
                 ' UserIDs is a "/"-separated list. An entry containing "-" marks a maintenance
                 ' user, and only the part before the dash, trimmed of spaces, is compared. For
                 ' example, "1234 - Tech/5678" gives maintenance "1234" and ordinary "5678".
-                Dim parms As List(Of String) = App.Configuration.UserIDs.Split("/").ToList
+                Dim userIds As List(Of String) = App.Configuration.UserIDs.Split("/").ToList
 
-                For Each prm As String In parms
-                    If prm.Contains("-") Then
-                        UserType = True
-                        prm = prm.Substring(0, prm.IndexOf("-")).Trim(" ")
+                For Each userId As String In userIds
+                    If userId.Contains("-") Then
+                        IsMaintenance = True
+                        userId = userId.Substring(0, userId.IndexOf("-")).Trim(" ")
 
                     End If
                     ' Service calls accept maintenance entries only, while any other action
                     ' accepts every listed ID.
                     If Action = "Service_Call" Then
-                        If prm = txtID.Text And UserType = True Then
+                        If userId = txtID.Text And IsMaintenance = True Then
                             IsValid = True
                         End If
                     Else
 
-                        If prm = txtID.Text Then
+                        If userId = txtID.Text Then
                             IsValid = True
                         End If
                     End If
-                    UserType = False
+                    IsMaintenance = False
                 Next
 
 
@@ -167,9 +167,9 @@ Public Class FrmSignOff
                     Me.Close()
                 Else
                     If Action = "Service_Call" Then
-                        BigMessageBox.Show(txtID.Text & " Is an Invalid Maintenance ID or this User Is Not Allowed to Sign Off on a Mechanical Service Call", "Invalid ID", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, CType(0, MessageBoxOptions))
+                        BigMessageBox.Show(txtID.Text & " Is an Invalid Maintenance ID or this User Is Not Allowed to Sign Off on a Mechanical Service Call", "Invalid ID", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, Nothing)
                     Else
-                        BigMessageBox.Show(txtID.Text & " Is an Invalid ID", "Invalid ID", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, CType(0, MessageBoxOptions))
+                        BigMessageBox.Show(txtID.Text & " Is an Invalid ID", "Invalid ID", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, Nothing)
                     End If
                     ' Clearing the text and InitialRead lets the next badge scan be read and
                     ' checked.
@@ -179,7 +179,7 @@ Public Class FrmSignOff
 
 
             Catch ex As Exception
-                BigMessageBox.Show("ID Check Failed. Try Again.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, CType(0, MessageBoxOptions))
+                BigMessageBox.Show("ID Check Failed. Try Again.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, Nothing)
                 txtID.Text = ""
                 AppLogger.LogMsg(LogLevel.Error, "Error Reading User ID from Badge", ex)
             End Try
