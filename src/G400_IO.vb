@@ -90,11 +90,11 @@ Public Class G400_IO
     ''' State must not be Nothing, because ToUpper would throw.
     ''' </summary>
     Public Sub LED_OnOff(LED As Integer, State As String)
-        Dim o As New OutputChange(LED, 0)
+        Dim o As OutputChange
         If State.ToUpper = "ON" Then
-            o = New OutputChange(LED, 1)
+            o = New OutputChange(LED, True)
         Else
-            o = New OutputChange(LED, 0)
+            o = New OutputChange(LED, False)
         End If
         SendPacket(MELLELIO.CabineTrack.TagStructure.Enums.MessageTypes.ioSetOutput, 1, o.XmlSerialize)
     End Sub
